@@ -1,0 +1,2 @@
+CREATE TABLE USERS (username TEXT, [password] TEXT);
+CREATE TABLE SPEEDYSEARCHERS (username TEXT, seconds INTEGER);

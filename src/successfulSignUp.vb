@@ -1,0 +1,3 @@
+Public Class successfulSignUp
+
+End Class

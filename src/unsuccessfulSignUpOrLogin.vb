@@ -1,0 +1,3 @@
+Public Class unsuccessfulSignUpOrLogin
+
+End Class
