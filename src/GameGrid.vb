@@ -8,7 +8,7 @@ Public Class GameGrid
 
     Private Sub GameGrid_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim randomNumber As New Random
-        Dim tileSize As Integer = pnlGrid.ClientSize.Width \ 5
+        Dim tileSize As Integer = Math.Min(pnlGrid.ClientSize.Width, pnlGrid.ClientSize.Height) \ 5
         Dim tile As PictureBox
         For row = 0 To 4
             For column = 0 To 4
