@@ -54,13 +54,14 @@ Public Class GameGrid
     'when no garbage is left hidden the clock stops, the time is saved and the game ends
 
     Private Sub saveTime()
-        Dim cnn As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=GarbageGrabberoosUsers.mdb")
-        cnn.Open()
-        Dim cmd As New OleDbCommand("INSERT INTO SPEEDYSEARCHERS (username, seconds) VALUES (?, ?)", cnn)
-        cmd.Parameters.AddWithValue("@username", Login.txtUsername.Text)
-        cmd.Parameters.AddWithValue("@seconds", seconds)
-        cmd.ExecuteNonQuery()
-        cnn.Close()
+        Using cnn As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=GarbageGrabberoosUsers.mdb")
+            cnn.Open()
+            Dim cmd As New OleDbCommand("INSERT INTO SPEEDYSEARCHERS (username, seconds) VALUES (?, ?)", cnn)
+            cmd.Parameters.AddWithValue("@username", Login.txtUsername.Text)
+            cmd.Parameters.AddWithValue("@seconds", seconds)
+            cmd.ExecuteNonQuery()
+            cnn.Close()
+        End Using
     End Sub
     'the time is saved under the name of the user who logged in
 

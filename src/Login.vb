@@ -26,14 +26,16 @@ Public Class Login
         Dim PassWord As String = ""
         Dim loginUsername As String = ""
         Dim loginPassword As String = ""
-        userName = checkUsername(loginUsername)
-
-        PassWord = validPassword(loginPassword)
         If e.KeyCode = Keys.Enter Then
+            e.IsInputKey = True
+            userName = checkUsername(loginUsername)
+
+            PassWord = validPassword(loginPassword)
             checkUserDatabase(userName, PassWord)
         End If
 
     End Sub
+    'only enter on the login button runs the same checks as a click, and it is kept from also clicking the button
 
     '-----------------VERIFICATION OF DATA------------------------
     Public Function checkUsername(ByRef loginUsernamee As String) As Object
@@ -103,36 +105,37 @@ Public Class Login
 
         cnString = "Provider=Microsoft.Jet.OLEDB.4.0;"
         dataSource = "Data Source=GarbageGrabberoosUsers.mdb"
-        Dim cnn As New OleDbConnection(cnString & dataSource)
-        cnn.Open()
+        Using cnn As New OleDbConnection(cnString & dataSource)
+            cnn.Open()
 
-        Dim cmd As New OleDbCommand("SELECT * FROM USERS WHERE username = ? AND password = ?", cnn)
-        cmd.Parameters.AddWithValue("@username", If(loginUsername, ""))
-        cmd.Parameters.AddWithValue("@password", If(loginPassword, ""))
-        'opening of the connection and then the creation of the command that will be executed
+            Dim cmd As New OleDbCommand("SELECT * FROM USERS WHERE username = ? AND password = ?", cnn)
+            cmd.Parameters.AddWithValue("@username", If(loginUsername, ""))
+            cmd.Parameters.AddWithValue("@password", hashPassword(loginUsername, loginPassword))
+            'opening of the connection and then the creation of the command that will be executed
 
-        Dim reader As OleDbDataReader ' creation of a data reader object which allows access to the database
-        reader = cmd.ExecuteReader
-        ' the execution of the command cmd is stored in reader
-        If reader.HasRows Then
-            While reader.Read
-                Me.Visible = False
-                Me.Enabled = False
-                MsgBox("Welcome back to Garbage Grabberoos " & loginUsername)
-                gameMenu.Visible = True
-                gameMenu.Enabled = True
-                userMatch = True
-            End While
-        Else
-            unsuccessfulSignUpOrLogin.Visible = True
-            unsuccessfulSignUpOrLogin.Enabled = True
-            Timer1.Enabled = True
-            cnn.Close()
-            Exit Sub
-        End If
-        'if the reader is reading data then and only then will the user be able to play the game otherwise they will be shown an error during the running of the program
+            Dim reader As OleDbDataReader ' creation of a data reader object which allows access to the database
+            reader = cmd.ExecuteReader
+            ' the execution of the command cmd is stored in reader
+            If reader.HasRows Then
+                While reader.Read
+                    Me.Visible = False
+                    Me.Enabled = False
+                    MsgBox("Welcome back to Garbage Grabberoos " & loginUsername)
+                    gameMenu.Visible = True
+                    gameMenu.Enabled = True
+                    userMatch = True
+                End While
+            Else
+                unsuccessfulSignUpOrLogin.Visible = True
+                unsuccessfulSignUpOrLogin.Enabled = True
+                Timer1.Enabled = True
+                cnn.Close()
+                Exit Sub
+            End If
+            'if the reader is reading data then and only then will the user be able to play the game otherwise they will be shown an error during the running of the program
 
-        cnn.Close() ' closing of the connection
+            cnn.Close() ' closing of the connection
+        End Using
     End Sub
 
 

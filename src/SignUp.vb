@@ -4,31 +4,32 @@ Public Class SignUp
     '-----------------STORING A NEW USER------------------------
     Private Sub btnSignUp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSignUp.Click
         Dim usernameTaken As Boolean
-        Dim cnn As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=GarbageGrabberoosUsers.mdb")
-        cnn.Open()
+        Using cnn As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=GarbageGrabberoosUsers.mdb")
+            cnn.Open()
 
-        Dim cmd As New OleDbCommand("SELECT * FROM USERS WHERE username = ?", cnn)
-        cmd.Parameters.AddWithValue("@username", txtUsername.Text)
-        usernameTaken = cmd.ExecuteReader.HasRows
-
-        If Len(txtUsername.Text) = 8 And Len(txtPassword.Text) = 6 And Not usernameTaken Then
-            cmd = New OleDbCommand("INSERT INTO USERS (username, [password]) VALUES (?, ?)", cnn)
+            Dim cmd As New OleDbCommand("SELECT * FROM USERS WHERE username = ?", cnn)
             cmd.Parameters.AddWithValue("@username", txtUsername.Text)
-            cmd.Parameters.AddWithValue("@password", txtPassword.Text)
-            cmd.ExecuteNonQuery()
-            Me.Visible = False
-            Me.Enabled = False
-            Login.Visible = True
-            Login.Enabled = True
-            successfulSignUp.Visible = True
-            successfulSignUp.Enabled = True
-        Else
-            unsuccessfulSignUpOrLogin.Visible = True
-            unsuccessfulSignUpOrLogin.Enabled = True
-            Timer1.Enabled = True
-        End If
+            usernameTaken = cmd.ExecuteReader.HasRows
 
-        cnn.Close()
+            If Len(txtUsername.Text) = 8 And Len(txtPassword.Text) = 6 And Not usernameTaken Then
+                cmd = New OleDbCommand("INSERT INTO USERS (username, [password]) VALUES (?, ?)", cnn)
+                cmd.Parameters.AddWithValue("@username", txtUsername.Text)
+                cmd.Parameters.AddWithValue("@password", hashPassword(txtUsername.Text, txtPassword.Text))
+                cmd.ExecuteNonQuery()
+                Me.Visible = False
+                Me.Enabled = False
+                Login.Visible = True
+                Login.Enabled = True
+                successfulSignUp.Visible = True
+                successfulSignUp.Enabled = True
+            Else
+                unsuccessfulSignUpOrLogin.Visible = True
+                unsuccessfulSignUpOrLogin.Enabled = True
+                Timer1.Enabled = True
+            End If
+
+            cnn.Close()
+        End Using
     End Sub
     'a username of 8 characters and a password of 6 characters, the same rule that login checks, are stored if the username is not taken
     'the user is then sent to the login form otherwise they are shown an error

@@ -2,14 +2,15 @@ Imports System.Data.OleDb
 Public Class speedySearchersBoard
 
     Private Sub speedySearchersBoard_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Dim cnn As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=GarbageGrabberoosUsers.mdb")
-        cnn.Open()
-        Dim cmd As New OleDbCommand("SELECT username, seconds FROM SPEEDYSEARCHERS ORDER BY seconds", cnn)
-        Dim reader As OleDbDataReader = cmd.ExecuteReader
-        While reader.Read
-            lstSpeedySearchers.Items.Add(reader("username") & " - " & reader("seconds") & " seconds")
-        End While
-        cnn.Close()
+        Using cnn As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=GarbageGrabberoosUsers.mdb")
+            cnn.Open()
+            Dim cmd As New OleDbCommand("SELECT username, seconds FROM SPEEDYSEARCHERS ORDER BY seconds", cnn)
+            Dim reader As OleDbDataReader = cmd.ExecuteReader
+            While reader.Read
+                lstSpeedySearchers.Items.Add(reader("username") & " - " & reader("seconds") & " seconds")
+            End While
+            cnn.Close()
+        End Using
     End Sub
     'every saved time is listed, the fastest first
 

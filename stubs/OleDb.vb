@@ -6,6 +6,7 @@ Imports System.Data.Common
 Imports Mono.Data.Sqlite
 
 Public Class OleDbConnection
+    Implements IDisposable
     Friend ReadOnly Connection As SqliteConnection
     Private ReadOnly dataFile As String
 
@@ -28,6 +29,10 @@ Public Class OleDbConnection
 
     Public Sub Close()
         Connection.Close()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Connection.Dispose()
     End Sub
 End Class
 
