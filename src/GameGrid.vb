@@ -60,7 +60,6 @@ Public Class GameGrid
             cmd.Parameters.AddWithValue("@username", Login.txtUsername.Text)
             cmd.Parameters.AddWithValue("@seconds", seconds)
             cmd.ExecuteNonQuery()
-            cnn.Close()
         End Using
     End Sub
     'the time is saved under the name of the user who logged in

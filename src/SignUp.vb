@@ -27,8 +27,6 @@ Public Class SignUp
                 unsuccessfulSignUpOrLogin.Enabled = True
                 Timer1.Enabled = True
             End If
-
-            cnn.Close()
         End Using
     End Sub
     'a username of 8 characters and a password of 6 characters, the same rule that login checks, are stored if the username is not taken

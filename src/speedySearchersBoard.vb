@@ -9,7 +9,6 @@ Public Class speedySearchersBoard
             While reader.Read
                 lstSpeedySearchers.Items.Add(reader("username") & " - " & reader("seconds") & " seconds")
             End While
-            cnn.Close()
         End Using
     End Sub
     'every saved time is listed, the fastest first
