@@ -38,8 +38,8 @@ Public Class Login
     'only enter on the login button runs the same checks as a click, and it is kept from also clicking the button
 
     '-----------------VERIFICATION OF DATA------------------------
-    Public Function checkUsername(ByRef loginUsernamee As String) As Object
-        loginUsernamee = txtUsername.Text
+    Public Function checkUsername(ByRef loginUsername As String) As Object
+        loginUsername = txtUsername.Text
         Dim usernameLegit As Boolean = False
         unsuccessfulSignUpOrLogin.Visible = False
         unsuccessfulSignUpOrLogin.Enabled = False
@@ -47,7 +47,7 @@ Public Class Login
 
 
         Do
-            If Len(loginUsernamee) = 8 Then
+            If Len(loginUsername) = 8 Then
                 usernameLegit = True
             Else
                 usernameLegit = False
@@ -57,8 +57,8 @@ Public Class Login
                 Exit Function
             End If
         Loop While usernameLegit = False
-        Return loginUsernamee
-        'sets the users input to the variable loginUsernamee
+        Return loginUsername
+        'sets the users input to the variable loginUsername
 
         'a boolean set to false
 
@@ -67,8 +67,8 @@ Public Class Login
         End Function
 
 
-    Public Function validPassword(ByRef loginPasswordd As String) As Object
-        loginPasswordd = txtPassword.Text
+    Public Function validPassword(ByRef loginPassword As String) As Object
+        loginPassword = txtPassword.Text
         Dim passwordLegit As Boolean = False
         successfulSignUp.Visible = False
         successfulSignUp.Enabled = False
@@ -76,12 +76,12 @@ Public Class Login
         unsuccessfulSignUpOrLogin.Enabled = False
 
 
-        'sets the users input to the variable loginPasswordd
+        'sets the users input to the variable loginPassword
 
         'a boolean set to false
 
         Do
-            If Len(loginPasswordd) = 6 Then
+            If Len(loginPassword) = 6 Then
                 passwordLegit = True
             Else
                 passwordLegit = False
@@ -91,7 +91,7 @@ Public Class Login
                 Exit Function
             End If
         Loop While passwordLegit = False
-        Return loginPasswordd
+        Return loginPassword
     End Function
 
 
